@@ -22,11 +22,13 @@ Module Tests
         Return String.Join("|", lines)
     End Function
 
-    ' Clicks Calculate Pay with the given boxes and returns the list, or the exception's type.
-    Private Function Calc(ByVal form As Form, ByVal txtPayHr As TextBox, ByVal txtHrs As TextBox, ByVal btnCalc As Button, ByVal lstPay As ListBox, ByVal payHr As String, ByVal hrs As String) As String
+    ' Clicks Calculate Pay on the form with the given boxes and returns the list, or the exception's type.
+    Private Function Calc(ByVal form As Form, ByVal payHr As String, ByVal hrs As String) As String
+        Dim btnCalc As Button = form.Controls("btnCalc")
+        Dim lstPay As ListBox = form.Controls("lstPay")
         form.Show()
-        txtPayHr.Text = payHr
-        txtHrs.Text = hrs
+        form.Controls("txtPayHr").Text = payHr
+        form.Controls("txtHrs").Text = hrs
         Try
             btnCalc.PerformClick()
         Catch ex As Exception
@@ -43,18 +45,17 @@ Module Tests
     End Function
 
     <STAThread()> Sub Main()
-        Dim f1 As New procbyval1.FrmProc
         Check("001 pay", "Code multiplies hours by pay per hour|Pay per hour from sub:  30|The pay from sub is: 300|Pay per hour from click event:  15|The pay from click event is: 150",
-              Calc(f1, f1.txtPayHr, f1.txtHrs, f1.btnCalc, f1.lstPay, "15", "10"))
+              Calc(New procbyval1.FrmProc, "15", "10"))
 
         Dim f2 As New funcif2.FrmProc
-        Check("002 overtime", "The pay is: 475", Calc(f2, f2.txtPayHr, f2.txtHrs, f2.btnCalc, f2.lstPay, "10", "45"))
-        Check("002 exactly 40", "The pay is: 475|The pay is: 400", Calc(f2, f2.txtPayHr, f2.txtHrs, f2.btnCalc, f2.lstPay, "10", "40"))
+        Check("002 overtime", "The pay is: 475", Calc(f2, "10", "45"))
+        Check("002 exactly 40", "The pay is: 475|The pay is: 400", Calc(f2, "10", "40"))
 
         Dim f3 As New funcbyref.FrmProc
-        Check("003 overtime", "The pay is: 950|The pay per hour is: 20", Calc(f3, f3.txtPayHr, f3.txtHrs, f3.btnCalc, f3.lstPay, "20", "45"))
+        Check("003 overtime", "The pay is: 950|The pay per hour is: 20", Calc(f3, "20", "45"))
         Check("003 rate raised by reference", "The pay is: 950|The pay per hour is: 20|The pay is: 660|The pay per hour is: 22",
-              Calc(f3, f3.txtPayHr, f3.txtHrs, f3.btnCalc, f3.lstPay, "12", "30"))
+              Calc(f3, "12", "30"))
 
         Dim f4 As New menuintro.frmMenu
         f4.Show()
@@ -63,11 +64,8 @@ Module Tests
 
         ' Error paths: an empty hours box throws a conversion error before anything is listed;
         ' a blank second box makes Divide show infinity.
-        Dim e1 As New procbyval1.FrmProc, e2 As New funcif2.FrmProc, e3 As New funcbyref.FrmProc
         Check("empty hours", "InvalidCastException InvalidCastException InvalidCastException",
-              String.Join(" ", Calc(e1, e1.txtPayHr, e1.txtHrs, e1.btnCalc, e1.lstPay, "15", ""),
-                          Calc(e2, e2.txtPayHr, e2.txtHrs, e2.btnCalc, e2.lstPay, "15", ""),
-                          Calc(e3, e3.txtPayHr, e3.txtHrs, e3.btnCalc, e3.lstPay, "15", "")))
+              String.Join(" ", Calc(New procbyval1.FrmProc, "15", ""), Calc(New funcif2.FrmProc, "15", ""), Calc(New funcbyref.FrmProc, "15", "")))
         Check("004 divide by blank", "Infinity", Menu(f4, f4.mnuDiv, "7", ""))
 
         Console.WriteLine(passed & " passed, " & failed & " failed")
