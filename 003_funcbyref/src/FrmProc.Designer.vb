@@ -20,11 +20,8 @@ Partial Class FrmProc
     Friend WithEvents lblPayHr As System.Windows.Forms.Label
     Friend WithEvents lblHrs As System.Windows.Forms.Label
     Friend WithEvents txtPayHr As System.Windows.Forms.TextBox
-    'REQ 4, PART 1
     Friend WithEvents txtHrs As System.Windows.Forms.TextBox
-    'REQ 5, PART 1
     Friend WithEvents btnCalc As System.Windows.Forms.Button
-    'REQ 6, PART 1
     Friend WithEvents lstPay As System.Windows.Forms.ListBox
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()

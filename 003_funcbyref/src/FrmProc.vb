@@ -1,4 +1,3 @@
-'REQ 1
 Public Class FrmProc
 
     Public Sub New()
@@ -16,7 +15,6 @@ Public Class FrmProc
         Application.Run(New FrmProc)
     End Sub
 
-    'REQ 6, PART 2
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         Dim intHrs As Integer
         Dim decPayHr As Decimal
@@ -44,7 +42,6 @@ Public Class FrmProc
 
     End Sub
 
-    'REQ 2 AND 3
     Public Function FuncPay(ByRef intHrs As Integer, ByRef decPayHr As Decimal) As Decimal
 
         ' The raise writes back to the caller; e.g. 30 hours at 12 gives rate 22 and pay 660.
@@ -54,7 +51,6 @@ Public Class FrmProc
 
     End Function
 
-    'REQ 2 AND 3
     Public Function FuncOvt(ByRef intHrs As Integer, ByRef decPayHr As Decimal) As Decimal
 
         Dim decOvt As Decimal
@@ -72,4 +68,3 @@ Public Class FrmProc
 
     End Function
 End Class
-'END REQ 1
