@@ -22,7 +22,7 @@ Public Class FrmProc
         decPayHr = CDec(txtPayHr.Text)
 
         curPay = FuncPay(intHours, decPayHr)
-        lstPay.Items.Add("The pay is: " & CStr(curPay))
+        lstPay.Items.Add("The pay is: " & curPay)
     End Sub
 
     Public Function FuncPay(ByVal intHrs As Integer, ByVal decPayHr As Decimal) As Decimal

@@ -45,7 +45,7 @@ Public Class FrmProc
     Public Function FuncPay(ByRef intHrs As Integer, ByRef decPayHr As Decimal) As Decimal
 
         ' The raise writes back to the caller; e.g. 30 hours at 12 gives rate 22 and pay 660.
-        decPayHr = decPayHr + CType(10, Decimal)
+        decPayHr = decPayHr + 10
 
         Return (intHrs * decPayHr)
 
@@ -55,15 +55,12 @@ Public Class FrmProc
 
         Dim decOvt As Decimal
         Dim decReg As Decimal
-        Dim decAmt As Decimal
 
-        decReg = CType(40 * decPayHr, Decimal)
+        decReg = 40 * decPayHr
         ' E.g. 45 hours at 20 gives 800 regular plus 5 × 20 × 1.5 = 150, so pay 950.
-        decOvt = CType(intHrs - 40, Decimal) * decPayHr * 1.5
+        decOvt = (intHrs - 40) * decPayHr * 1.5
 
-        decAmt = decReg + decOvt
-
-        Return decAmt
+        Return decReg + decOvt
 
 
     End Function
